@@ -4,10 +4,12 @@ Public Class frmRefrRanger
 
     Private Sub btnYes_Click(sender As Object, e As EventArgs) Handles btnYes.Click
         Try
-            ' With no matching process the empty array index throws; the catch ignores it and
-            ' installing still proceeds.
-            Process.GetProcessesByName("Ref'r'Ranger")(0).Kill
+            ' Every running instance is closed; if one can't be, installing does not proceed.
+            For Each refrRanger In Process.GetProcessesByName("Ref'r'Ranger")
+                refrRanger.Kill
+            Next
         Catch
+            Return
         End Try
         RaiseEvent Action(True)
     End Sub
