@@ -3,8 +3,6 @@ Public Class frmStart
     Public Event Complete()
 
     Private Sub frmStart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim newSetupExists As Boolean = False
-
         ' Hidden in silent mode; DoEvents lets the form paint before the blocking server check.
         Me.Visible = Not Start.Silent
         Application.DoEvents
@@ -20,8 +18,7 @@ Public Class frmStart
         End If
 
         Start.Install.CheckForUpdates(True)
-        newSetupExists = Start.Install.NewSetupExists
-        If Not Start.Silent And Not newSetupExists Then
+        If Not Start.Silent And Not Start.Install.NewSetupExists Then
             RaiseEvent ShowUpdateForm()
         Else
             If Not Start.Silent Then
