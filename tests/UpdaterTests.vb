@@ -1,4 +1,4 @@
-Public Class JobTests
+Public Class UpdaterTests
     Private ReadOnly Dir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath, IO.Path.GetRandomFileName)).FullName
 
     ' Points Start.Install at a server and a local copy in a folder of this test; Nothing leaves a file out.
@@ -11,7 +11,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job1_ServerUnreachable_ShowsOkThatRaisesComplete()
+    Public Sub ServerUnreachable_ShowsOkThatRaisesComplete()
         SetUp(Nothing, Nothing)
         Dim form As New frmStart, completed As Boolean
         AddHandler form.Complete, Sub() completed = True
@@ -23,7 +23,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job2_UpToDate_SaysCurrentVersionInstalled()
+    Public Sub UpToDate_SaysCurrentVersionInstalled()
         SetUp("v2", "v2")
         Dim form As New frmStart
         form.Show
@@ -33,7 +33,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job3_UpdateAvailable_ShowsUpdateFormAndInstallStartsTheSetup()
+    Public Sub UpdateAvailable_ShowsUpdateFormAndInstallStartsTheSetup()
         SetUp("#!/bin/sh" & vbLf & "touch ""$0.ran""" & vbLf, "old")
         Start.StartForm = New frmStart
         Start.StartForm.Show
@@ -50,7 +50,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job4_MainProgramRunning_YesClosesItAndAllowsInstall()
+    Public Sub MainProgramRunning_YesClosesItAndAllowsInstall()
         ' Detached, as a user starts it: Mono names its own descendants by their full path.
         Process.Start("sh", "-c '" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/RefrRanger.sh") & " >/dev/null &'")
         Assert.True(SpinWait.SpinUntil(Function() Process.GetProcessesByName("Ref'r'Ranger").Length > 0, 10000))
@@ -92,7 +92,7 @@ Public Class JobTests
     End Function
 
     <Fact>
-    Public Sub Job5_SilentRun_StartsTheSetupOnlyWhenTheServerHasANewOne()
+    Public Sub SilentRun_StartsTheSetupOnlyWhenTheServerHasANewOne()
         SetUp("#!/bin/sh" & vbLf & "echo setup ran" & vbLf, "old")
         Assert.Equal("setup ran" & vbLf, RunSilent)
         Assert.Equal("", RunSilent)
